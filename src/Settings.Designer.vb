@@ -2,12 +2,14 @@ Option Strict On
 Option Explicit On
 
 
+Namespace My
+
 <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator", "11.0.0.0"),  _
  Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
-Friend NotInheritable Class Settings
+Friend NotInheritable Class MySettings
     Inherits Global.System.Configuration.ApplicationSettingsBase
     
-    Private Shared defaultInstance As Settings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New Settings()),Settings)
+    Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings()),MySettings)
     
 #Region "My.Settings Auto-Save Functionality"
 #If _MyType = "WindowsForms" Then
@@ -24,7 +26,7 @@ Friend NotInheritable Class Settings
 #End If
 #End Region
     
-    Public Shared ReadOnly Property [Default]() As Settings
+    Public Shared ReadOnly Property [Default]() As MySettings
         Get
             
 #If _MyType = "WindowsForms" Then
@@ -41,3 +43,5 @@ Friend NotInheritable Class Settings
         End Get
     End Property
 End Class
+
+End Namespace
