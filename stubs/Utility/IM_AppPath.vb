@@ -4,10 +4,11 @@ Namespace Path
     Public Class IM_AppPath
 
         ''' <summary>
-        ''' The folder the program runs from, without a trailing separator.
+        ''' The program's folder (this library is installed beside the program), without a trailing
+        ''' separator.
         ''' </summary>
         Public Shared Function GetPath() As String
-            Return AppDomain.CurrentDomain.BaseDirectory.TrimEnd(IO.Path.DirectorySeparatorChar)
+            Return IO.Path.GetDirectoryName(GetType(IM_AppPath).Assembly.Location)
         End Function
 
         ''' <summary>
