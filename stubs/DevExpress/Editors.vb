@@ -105,7 +105,7 @@ Namespace DevExpress.XtraEditors
     ''' An editor made of one inner Windows Forms control that fills it; Text is the inner control's.
     ''' </summary>
     Public MustInherit Class BaseEdit
-        Inherits Control
+        Inherits Panel
 
         Protected ReadOnly Editor As Control
 
