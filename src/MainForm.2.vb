@@ -141,7 +141,7 @@ Partial Public Class MainForm
     Private Sub Box_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles NCovSameNoBox.ButtonClick, NCovSameArriveBox.ButtonClick, provinceBox.ButtonClick, cityBox.ButtonClick, districtBox.ButtonClick
         Select Case e.Button.Kind
             Case DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis
-            Case DevExpress.XtraEditors.Controls.ButtonPredefines.Close
+            Case DevExpress.XtraEditors.Controls.ButtonPredefines.Delete
                 ' Both Text and EditValue are cleared because the scan methods read Text.
                 CType(sender, ButtonEdit).Text = String.Empty
                 CType(sender, ButtonEdit).EditValue = String.Empty

@@ -47,11 +47,11 @@ Public Class MD_Area
         End If
 
         Dim Entity As String = sb.ToString
-        ' Drops the CRLF left by the last AppendLine. The key and num lines are always present, so
-        ' the string is never shorter than two characters.
-        Entity = Entity.Substring(0, Entity.Length - 2)
+        ' Drops the line break (Environment.NewLine) left by the last AppendLine. The key and num
+        ' lines are always present, so the string is never shorter than the line break.
+        Entity = Entity.Substring(0, Entity.Length - Environment.NewLine.Length)
         ' With key, num and province=P, this gives key=YOUR_API_KEY&num=200&province=P.
-        Entity = Entity.Replace(vbCrLf, "&")
+        Entity = Entity.Replace(Environment.NewLine, "&")
         Dim result As String = DoGet("http://api.tianapi.com", "txapi/ncovnearby/index", Entity, 0)
 
         Console.WriteLine(result)

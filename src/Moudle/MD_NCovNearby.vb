@@ -33,10 +33,10 @@ Public Class MD_NCovNearby
         End If
 
         Dim Entity As String = sb.ToString
-        ' Removes the trailing CRLF first; otherwise the Replace below would leave a stray & at
+        ' Removes the trailing line break first; otherwise the Replace below would leave a stray & at
         ' the end of the query.
-        Entity = Entity.Substring(0, Entity.Length - 2)
-        Entity = Entity.Replace(vbCrLf, "&")
+        Entity = Entity.Substring(0, Entity.Length - Environment.NewLine.Length)
+        Entity = Entity.Replace(Environment.NewLine, "&")
 
         Dim result As String = DoGet("http://api.tianapi.com", "txapi/ncovnearby/index", Entity, 0)
 

@@ -31,9 +31,9 @@ Public Class MD_NCovSame
         End If
 
         Dim Entity As String = sb.ToString
-        ' Strips the final CRLF so the joined query has no trailing &.
-        Entity = Entity.Substring(0, Entity.Length - 2)
-        Entity = Entity.Replace(vbCrLf, "&")
+        ' Strips the final line break so the joined query has no trailing &.
+        Entity = Entity.Substring(0, Entity.Length - Environment.NewLine.Length)
+        Entity = Entity.Replace(Environment.NewLine, "&")
 
         Dim result As String = DoGet("http://api.tianapi.com", "txapi/ncovsame/index", Entity, 0)
 

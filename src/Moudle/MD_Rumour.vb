@@ -25,8 +25,8 @@ Public Class MD_Rumour
         End If
 
         Dim Entity As String = sb.ToString
-        Entity = Entity.Substring(0, Entity.Length - 2)
-        Entity = Entity.Replace(vbCrLf, "&")
+        Entity = Entity.Substring(0, Entity.Length - Environment.NewLine.Length)
+        Entity = Entity.Replace(Environment.NewLine, "&")
 
         Dim result As String = DoGet("http://api.tianapi.com", "txapi/rumour/index", Entity, 0)
 

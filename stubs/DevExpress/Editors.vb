@@ -155,7 +155,7 @@ Namespace DevExpress.XtraEditors
         Private Sub AddButton(button As EditorButton)
             Dim glyph As String
             Select Case button.Kind
-                Case ButtonPredefines.Close, ButtonPredefines.Delete
+                Case ButtonPredefines.Delete
                     glyph = "×"
                 Case ButtonPredefines.Combo
                     glyph = "▼"
@@ -305,8 +305,6 @@ End Namespace
 Namespace DevExpress.XtraEditors.Controls
 
     Public Enum ButtonPredefines
-        Glyph
-        Close
         Delete
         Ellipsis
         Combo
