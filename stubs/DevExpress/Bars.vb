@@ -5,32 +5,22 @@ Imports DevExpress.Utils
 Namespace DevExpress.XtraBars
 
     Public Enum BarCanDockStyle
-        Floating
-        Left
-        Top
-        Right
         Bottom
     End Enum
 
     Public Enum BarDockStyle
         None
-        Left
-        Top
-        Right
         Bottom
     End Enum
 
     Public Enum BarStaticItemSize
         None
-        Content
         Spring
     End Enum
 
     Public Enum BarItemPaintStyle
         Standard
-        Caption
         CaptionInMenu
-        CaptionGlyph
     End Enum
 
     ''' <summary>
@@ -212,9 +202,7 @@ Namespace DevExpress.XtraBars.Navigation
 
     Public Enum ItemShowMode
         [Default]
-        Image
         Text
-        ImageAndText
     End Enum
 
     ''' <summary>

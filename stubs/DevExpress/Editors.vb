@@ -20,8 +20,6 @@ Namespace DevExpress.XtraEditors
     Public Enum LabelAutoSizeMode
         [Default]
         None
-        Horizontal
-        Vertical
     End Enum
 
     Public Enum ImageAlignToText
@@ -269,12 +267,10 @@ Namespace DevExpress.XtraEditors
         Public Sub New(description As Object, value As Object, imageIndex As Integer)
             Me.Description = description
             Me.Value = value
-            Me.ImageIndex = imageIndex
         End Sub
 
         Public ReadOnly Property Description As Object
         Public ReadOnly Property Value As Object
-        Public ReadOnly Property ImageIndex As Integer
 
         Public Overrides Function ToString() As String
             Return If(Description Is Nothing, String.Empty, Description.ToString())
@@ -314,27 +310,20 @@ Namespace DevExpress.XtraEditors.Controls
         Clip
         Stretch
         Zoom
-        Squeeze
     End Enum
 
     Public Enum CameraMenuItemVisibility
         Auto
-        Always
-        Never
     End Enum
 
     Public Enum TextEditStyles
         Standard
         DisableTextEditor
-        HideTextEditor
     End Enum
 
     Public Enum BorderStyles
         [Default]
         NoBorder
-        Simple
-        Flat
-        Style3D
     End Enum
 
     Public Class EditorButton
@@ -463,7 +452,7 @@ Namespace DevExpress.XtraEditors.Repository
                 Select Case value
                     Case PictureSizeMode.Stretch
                         box.SizeMode = PictureBoxSizeMode.StretchImage
-                    Case PictureSizeMode.Zoom, PictureSizeMode.Squeeze
+                    Case PictureSizeMode.Zoom
                         box.SizeMode = PictureBoxSizeMode.Zoom
                     Case Else
                         box.SizeMode = PictureBoxSizeMode.Normal

@@ -11,29 +11,21 @@ Namespace DevExpress.XtraTreeList
 
     Public Enum TreeListViewStyle
         [Default]
-        TreeList
         TreeView
     End Enum
 
     Public Enum ShowButtonModeEnum
         [Default]
-        ShowAlways
         ShowForFocusedRow
-        ShowForFocusedCell
-        ShowOnlyInEditor
     End Enum
 
     Public Enum DrawFocusRectStyle
         None
-        RowFocus
-        CellFocus
-        RowFullFocus
     End Enum
 
     Public Enum TreeListAnimationType
         [Default]
         AnimateAllContent
-        AnimateFocusedItem
         NeverAnimate
         AllAnimations
     End Enum
@@ -41,10 +33,6 @@ Namespace DevExpress.XtraTreeList
     Public Enum LineStyle
         None
         Percent50
-        Dark
-        Light
-        Wide
-        Large
         LargeDot
         Solid
     End Enum
@@ -105,9 +93,8 @@ Namespace DevExpress.XtraTreeList
 
         Private Sub SetFocusedNode(node As TreeListNode)
             If node Is focusedRow Then Return
-            Dim old As TreeListNode = focusedRow
             focusedRow = node
-            RaiseEvent FocusedNodeChanged(Me, New FocusedNodeChangedEventArgs(old, node))
+            RaiseEvent FocusedNodeChanged(Me, New FocusedNodeChangedEventArgs(node))
         End Sub
 
         ''' <summary>
@@ -222,12 +209,10 @@ Namespace DevExpress.XtraTreeList
     Public Class FocusedNodeChangedEventArgs
         Inherits EventArgs
 
-        Public Sub New(oldNode As TreeListNode, node As TreeListNode)
-            Me.OldNode = oldNode
+        Public Sub New(node As TreeListNode)
             Me.Node = node
         End Sub
 
-        Public ReadOnly Property OldNode As TreeListNode
         Public ReadOnly Property Node As TreeListNode
     End Class
 

@@ -11,28 +11,22 @@ Namespace DevExpress.Utils
 
     Public Enum HorzAlignment
         [Default]
-        Near
         Center
-        Far
     End Enum
 
     Public Enum VertAlignment
         [Default]
         Top
         Center
-        Bottom
     End Enum
 
     Public Enum WordWrap
         [Default]
-        Wrap
         NoWrap
     End Enum
 
     Public Enum FormatType
         None
-        Numeric
-        DateTime
         Custom
     End Enum
 
