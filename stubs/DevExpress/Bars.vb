@@ -41,7 +41,7 @@ Namespace DevExpress.XtraBars
         Public Property Form As Control
         Public Property MaxItemId As Integer
         Public Property StatusBar As Bar
-        Public ReadOnly Property Bars As New BarCollection
+        Public ReadOnly Property Bars As New RangeCollection(Of Bar)
         Public ReadOnly Property DockControls As New List(Of BarDockControl)
         Public ReadOnly Property Items As New BarItemCollection(Me)
 
@@ -62,18 +62,8 @@ Namespace DevExpress.XtraBars
         End Sub
     End Class
 
-    Public Class BarCollection
-        Inherits Collection(Of Bar)
-
-        Public Sub AddRange(bars As Bar())
-            For Each bar As Bar In bars
-                Add(bar)
-            Next
-        End Sub
-    End Class
-
     Public Class BarItemCollection
-        Inherits Collection(Of BarItem)
+        Inherits RangeCollection(Of BarItem)
 
         Private ReadOnly manager As BarManager
 
@@ -81,11 +71,9 @@ Namespace DevExpress.XtraBars
             Me.manager = manager
         End Sub
 
-        Public Sub AddRange(items As BarItem())
-            For Each item As BarItem In items
-                item.Manager = manager
-                Add(item)
-            Next
+        Protected Overrides Sub InsertItem(index As Integer, item As BarItem)
+            MyBase.InsertItem(index, item)
+            item.Manager = manager
         End Sub
     End Class
 
@@ -96,7 +84,7 @@ Namespace DevExpress.XtraBars
         Public Property DockRow As Integer
         Public Property DockStyle As BarDockStyle
         Public Property Text As String
-        Public ReadOnly Property LinksPersistInfo As New LinksInfo
+        Public ReadOnly Property LinksPersistInfo As New RangeCollection(Of LinkPersistInfo)
         Public ReadOnly Property OptionsBar As New BarOptions
     End Class
 
@@ -104,16 +92,6 @@ Namespace DevExpress.XtraBars
         Public Property AllowQuickCustomization As Boolean
         Public Property DrawDragBorder As Boolean
         Public Property UseWholeRow As Boolean
-    End Class
-
-    Public Class LinksInfo
-        Inherits Collection(Of LinkPersistInfo)
-
-        Public Sub AddRange(links As LinkPersistInfo())
-            For Each link As LinkPersistInfo In links
-                Add(link)
-            Next
-        End Sub
     End Class
 
     Public Class LinkPersistInfo
@@ -260,7 +238,7 @@ Namespace DevExpress.XtraBars.Navigation
     End Class
 
     Public Class PageCollection
-        Inherits Collection(Of NavigationPageBase)
+        Inherits RangeCollection(Of NavigationPageBase)
 
         Private ReadOnly pane As TabPane
 
@@ -269,12 +247,10 @@ Namespace DevExpress.XtraBars.Navigation
         End Sub
 
         ''' <summary>
-        ''' Adds the pages and lays the tabs out in this order.
+        ''' Lays the tabs out in the order of the pages.
         ''' </summary>
-        Public Sub AddRange(pages As NavigationPageBase())
-            For Each page As NavigationPageBase In pages
-                Add(page)
-            Next
+        Protected Overrides Sub InsertItem(index As Integer, item As NavigationPageBase)
+            MyBase.InsertItem(index, item)
             pane.TabPages.Clear()
             pane.TabPages.AddRange(Items.ToArray())
         End Sub

@@ -338,15 +338,9 @@ Namespace DevExpress.XtraEditors.Controls
     ''' The buttons of an editor; Added tells the editor of each new one.
     ''' </summary>
     Public Class EditorButtonCollection
-        Inherits Collection(Of EditorButton)
+        Inherits RangeCollection(Of EditorButton)
 
         Public Event Added As Action(Of EditorButton)
-
-        Public Sub AddRange(buttons As EditorButton())
-            For Each button As EditorButton In buttons
-                Add(button)
-            Next
-        End Sub
 
         Protected Overrides Sub InsertItem(index As Integer, item As EditorButton)
             MyBase.InsertItem(index, item)
@@ -407,16 +401,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
-    End Class
-
-    Public Class RepositoryItemCollection
-        Inherits Collection(Of RepositoryItem)
-
-        Public Sub AddRange(items As RepositoryItem())
-            For Each item As RepositoryItem In items
-                Add(item)
-            Next
         End Sub
     End Class
 

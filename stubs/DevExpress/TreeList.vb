@@ -61,7 +61,7 @@ Namespace DevExpress.XtraTreeList
 
         Public ReadOnly Property Columns As New TreeListColumnCollection
         Public ReadOnly Property Nodes As TreeListNodes
-        Public ReadOnly Property RepositoryItems As New RepositoryItemCollection
+        Public ReadOnly Property RepositoryItems As New RangeCollection(Of RepositoryItem)
         Public ReadOnly Property Appearance As New TreeListAppearanceCollection
         Public ReadOnly Property OptionsBehavior As New TreeListOptionsBehavior
         Public ReadOnly Property OptionsClipboard As New TreeListOptionsClipboard
@@ -308,13 +308,7 @@ Namespace DevExpress.XtraTreeList.Columns
     ''' The columns; each column's AbsoluteIndex is its place here.
     ''' </summary>
     Public Class TreeListColumnCollection
-        Inherits Collection(Of TreeListColumn)
-
-        Public Sub AddRange(columns As TreeListColumn())
-            For Each column As TreeListColumn In columns
-                Add(column)
-            Next
-        End Sub
+        Inherits RangeCollection(Of TreeListColumn)
 
         Protected Overrides Sub InsertItem(index As Integer, item As TreeListColumn)
             MyBase.InsertItem(index, item)

@@ -110,6 +110,19 @@ Namespace DevExpress.Utils
     End Class
 
     ''' <summary>
+    ''' A collection that the designer fills with AddRange.
+    ''' </summary>
+    Public Class RangeCollection(Of T)
+        Inherits Collection(Of T)
+
+        Public Sub AddRange(items As T())
+            For Each item As T In items
+                Add(item)
+            Next
+        End Sub
+    End Class
+
+    ''' <summary>
     ''' The serialized form of an image collection in a form's resources.
     ''' </summary>
     Public Class ImageCollectionStreamer
