@@ -128,14 +128,14 @@ Namespace DevExpress.XtraTreeList
         ''' <summary>
         ''' The shown columns in their order.
         ''' </summary>
-        Public Function VisibleColumns() As List(Of TreeListColumn)
+        Private Function VisibleColumns() As List(Of TreeListColumn)
             Return Columns.Where(Function(column) column.Visible).OrderBy(Function(column) column.VisibleIndex).ToList()
         End Function
 
         ''' <summary>
         ''' Every row, each followed by its children.
         ''' </summary>
-        Public Function AllNodes() As List(Of TreeListNode)
+        Private Function AllNodes() As List(Of TreeListNode)
             Dim result As New List(Of TreeListNode)
             Dim add As Action(Of TreeListNodes) = Nothing
             add = Sub(level)
