@@ -8,7 +8,7 @@ Namespace Moudle
 Public Class MD_Area
     Public Property code As String
     Public Property msg As String
-    Public Property newslist As List(Of NCovNearby)
+    Public Property newslist As List(Of Area)
 
     ''' <summary>
     ''' 访问新型冠状病毒国内数据信息
@@ -52,7 +52,7 @@ Public Class MD_Area
         Entity = Entity.Substring(0, Entity.Length - Environment.NewLine.Length)
         ' With key, num and province=P, this gives key=YOUR_API_KEY&num=200&province=P.
         Entity = Entity.Replace(Environment.NewLine, "&")
-        Dim result As String = DoGet("http://api.tianapi.com", "txapi/ncovnearby/index", Entity, 0)
+        Dim result As String = DoGet("http://api.tianapi.com", "txapi/area/index", Entity, 0)
 
         Console.WriteLine(result)
 

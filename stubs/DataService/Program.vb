@@ -83,6 +83,12 @@ Module Program
                 rows = RowsOf("ncovsame").Where(Function(row) Fits(row("type"), q("type"), True) AndAlso Fits(row("no"), q("no"), False) AndAlso Fits(row("pos_end"), q("arrive"), False))
             Case "/txapi/ncovnearby/index"
                 rows = RowsOf("ncovnearby").Where(Function(row) Fits(row("province"), q("province"), False) AndAlso Fits(row("city"), q("city"), False) AndAlso Fits(row("district"), q("district"), False))
+            Case "/txapi/area/index"
+                ' Each filter is an id, province down to village; the reply is the level below the
+                ' last one given (the provinces when none is), or that village itself.
+                Dim levels As String() = {"province", "city", "county", "town", "village"}
+                Dim depth As Integer = Math.Min(Array.FindLastIndex(levels, Function(level) q(level) <> "") + 2, levels.Length)
+                rows = RowsOf("area").Where(Function(row) levels.All(Function(level) Fits(row(level & "id"), q(level), True)) AndAlso levels.Count(Function(level) row(level & "id") IsNot Nothing) = depth)
             Case "/txapi/rumour/index"
                 rows = RowsOf("rumour").Where(Function(row) Fits(row("title"), q("word"), False) OrElse Fits(row("desc"), q("word"), False))
             Case Else

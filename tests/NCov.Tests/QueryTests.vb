@@ -92,9 +92,9 @@ Public Class QueryTests
         Dim empty As MD_Area = MD_Area.Load("{""code"":250,""msg"":""数据返回为空""}")
         Assert.Equal({"250", "数据返回为空"}, {empty.code, empty.msg})
         Assert.Null(empty.newslist)
-        Dim area As MD_Area = MD_Area.GetArea("", "广东省", "", "", "", "")
+        Dim area As MD_Area = MD_Area.GetArea("", "440000", "", "", "", "")
         Assert.Equal("200", area.code)
-        Assert.Equal({"天河区某小区", "南山区某小区"}, area.newslist.Select(Function(row) row.locale))
+        Assert.Equal({"广州市", "深圳市"}, area.newslist.Select(Function(row) row.cityname))
     End Sub
 
     <Fact>
@@ -107,7 +107,7 @@ Public Class QueryTests
             Assert.Equal({"/txapi/ncovsame/index?key=YOUR_API_KEY&num=200&type=2",
                           "/txapi/ncovnearby/index?key=YOUR_API_KEY&num=200&district=3",
                           "/txapi/rumour/index?key=YOUR_API_KEY&num=200",
-                          "/txapi/ncovnearby/index?key=YOUR_API_KEY&num=200&city=c&village=v"}, service.Targets)
+                          "/txapi/area/index?key=YOUR_API_KEY&num=200&city=c&village=v"}, service.Targets)
         End Using
     End Sub
 
