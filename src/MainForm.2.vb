@@ -82,6 +82,7 @@ Partial Public Class MainForm
     Private Sub ContactUsBtn_Click(sender As Object, e As EventArgs) Handles ContactUsBtn.Click
         Dim frm As New ContactUs()
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 #End Region
 
@@ -164,7 +165,7 @@ Partial Public Class MainForm
             Return
         End If
 
-        If NCov.newslist Is Nothing Then
+        If NCov.newslist Is Nothing OrElse NCov.newslist.Count = 0 Then
             IM_Log.Showlog("查询无结果！", MsgType.Info)
             Return
         End If
@@ -253,7 +254,6 @@ Partial Public Class MainForm
         ' String.Format lines.
         If item.desc.currentConfirmedIncr Is Nothing Then
             NCovCurrentConfirmedIncrBox.Text = "较昨日无变化"
-            NCovSeriousIncrPercentBox.Text = "较昨日无变化"
         End If
         If item.desc.confirmedIncr Is Nothing Then
             NCovConfirmedIncrBox.Text = "较昨日无变化"
@@ -263,6 +263,7 @@ Partial Public Class MainForm
         End If
         If item.desc.seriousIncr Is Nothing Then
             NCovSeriousIncrBox.Text = "较昨日无变化"
+            NCovSeriousIncrPercentBox.Text = "较昨日无变化"
         End If
         If item.desc.curedIncr Is Nothing Then
             NCovCuredIncrBox.Text = "较昨日无变化"
@@ -302,7 +303,7 @@ Partial Public Class MainForm
             Return
         End If
 
-        If NCovCityList.newslist Is Nothing Then
+        If NCovCityList.newslist Is Nothing OrElse NCovCityList.newslist.Count = 0 Then
             IM_Log.Showlog("查询无结果！", MsgType.Info)
             Return
         End If
@@ -311,6 +312,7 @@ Partial Public Class MainForm
         NCovCityTree.Nodes.Clear()
 
         Dim confirmedCount As Integer = 0
+        Dim suspectedCount As Integer = 0
         Dim curedCount As Integer = 0
         Dim deadCount As Integer = 0
         Dim curedPercent As String = "0%"
@@ -324,10 +326,15 @@ Partial Public Class MainForm
         For Each child1 As NCovCity In NCovCityList.newslist
             child1.curedPercent = String.Format("{0}%", Math.Round(CInt(child1.curedCount) / CInt(child1.confirmedCount) * 100, 2))
             child1.deadPercent = String.Format("{0}%", Math.Round(CInt(child1.deadCount) / CInt(child1.confirmedCount) * 100, 2))
+            If CInt(child1.confirmedCount) = 0 Then
+                child1.curedPercent = "0%"
+                child1.deadPercent = "0%"
+            End If
 
             Dim node1 As TreeListNode = NCovCityTree.AppendNode(New Object() {child1, child1.provinceName, child1.confirmedCount, child1.curedCount, child1.curedPercent, child1.deadCount, child1.deadPercent}, contry)
 
             confirmedCount += CInt(child1.confirmedCount)
+            suspectedCount += CInt(child1.suspectedCount)
             curedCount += CInt(child1.curedCount)
             deadCount += CInt(child1.deadCount)
 
@@ -353,7 +360,7 @@ Partial Public Class MainForm
         ' Example: 50 cured of 1000 and 0 of 100 give 50 / 1100 = 4.55%.
         curedPercent = String.Format("{0}%", Math.Round(curedCount / confirmedCount * 100, 2))
         deadPercent = String.Format("{0}%", Math.Round(deadCount / confirmedCount * 100, 2))
-        contry.SetValue(0, New NCovCity("全国", confirmedCount.ToString, curedCount.ToString, curedCount.ToString, deadCount.ToString))
+        contry.SetValue(0, New NCovCity("全国", confirmedCount.ToString, suspectedCount.ToString, curedCount.ToString, deadCount.ToString))
         contry.SetValue(1, "全国")
         ' Column indexes 0 to 6 must match the order of the arrays passed to AppendNode for
         ' province and city rows.
@@ -504,6 +511,7 @@ Partial Public Class MainForm
         Dim frm As New ShowImage
         frm.ImageBox.Image = box.Image
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub NCovNewsTree_FocusedNodeChanged(sender As Object, e As FocusedNodeChangedEventArgs) Handles NCovNewsTree.FocusedNodeChanged

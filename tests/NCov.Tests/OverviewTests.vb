@@ -75,9 +75,15 @@ Public Class OverviewTests
 
     <Fact>
     Public Sub AReplyWithoutRowsSaysSoAndKeepsTheScreen()
-        Using form As MainForm = OpenMain(), service As New FakeService("{""code"":""200"",""msg"":""success""}")
-            Assert.Equal({"查询无结果！", "查询无结果！"}, Messages(AddressOf form.DoRefrushNCovBtn.PerformClick))
-            Assert.Equal("76000", form.NCovConfirmedCountBox.Text)
+        Using form As MainForm = OpenMain()
+            ' No newslist at all, then an empty one.
+            For Each reply As String In {"{""code"":""200"",""msg"":""success""}", "{""code"":""200"",""msg"":""success"",""newslist"":[]}"}
+                Using service As New FakeService(reply)
+                    Assert.Equal({"查询无结果！", "查询无结果！"}, Messages(AddressOf form.DoRefrushNCovBtn.PerformClick))
+                End Using
+                Assert.Equal("76000", form.NCovConfirmedCountBox.Text)
+                Assert.Equal("1300", Cells(form.NCovCityTree.Nodes(0))(1))
+            Next
         End Using
     End Sub
 
