@@ -72,7 +72,7 @@ Partial Public Class MainForm
 
     '关闭主窗体
     Private Sub MainForm_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        WinForm.AnimateWindow(Me.Handle, 1500, 65552)
+        WinForm.AnimateWindow(Me.Handle, 1500, AwHide Or AwCenter)
     End Sub
 
 #End Region
@@ -90,7 +90,7 @@ Partial Public Class MainForm
 
     '显示主窗体
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles Me.Load
-        WinForm.AnimateWindow(Me.Handle, 1500, 655360)
+        WinForm.AnimateWindow(Me.Handle, 1500, AwActivate Or AwBlend)
     End Sub
 
     '重置时间

@@ -7,9 +7,9 @@ Partial Public Class MainForm
 
     Private Sub InitializeComponentPart4()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
-        CType(Me.NCovRumourTitleBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AppearanceReadOnly.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        CType(Me.NCovRumourTitleBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AppearanceReadOnly.Options.UseFont = True
-        CType(Me.NCovRumourTitleBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AutoHeight = False
+        Me.NCovRumourTitleBox.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.NCovRumourTitleBox.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.NCovRumourTitleBox.Properties.AutoHeight = False
         Me.NCovRumourTitleBox.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.NCovRumourTitleBox.Size = New System.Drawing.Size(374, 30)
         Me.NCovRumourTitleBox.TabIndex = 2
@@ -29,8 +29,8 @@ Partial Public Class MainForm
         Me.TelPanelBox.Location = New System.Drawing.Point(10, 10)
         Me.TelPanelBox.Name = "TelPanelBox"
         Me.TelPanelBox.Properties.AllowFocused = False
-        CType(Me.TelPanelBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).Appearance.BackColor = System.Drawing.Color.Transparent
-        CType(Me.TelPanelBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).Appearance.Options.UseBackColor = True
+        Me.TelPanelBox.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.TelPanelBox.Properties.Appearance.Options.UseBackColor = True
         Me.TelPanelBox.Properties.ShowCameraMenuItem = DevExpress.XtraEditors.Controls.CameraMenuItemVisibility.Auto
         Me.TelPanelBox.Properties.ShowMenu = False
         Me.TelPanelBox.Properties.SizeMode = DevExpress.XtraEditors.Controls.PictureSizeMode.Stretch
@@ -54,8 +54,8 @@ Partial Public Class MainForm
         Me.NewsDetailBox.Location = New System.Drawing.Point(10, 355)
         Me.NewsDetailBox.MenuManager = Me.BarBox
         Me.NewsDetailBox.Name = "NewsDetailBox"
-        CType(Me.NewsDetailBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).Appearance.Font = New System.Drawing.Font("微软雅黑", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        CType(Me.NewsDetailBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).Appearance.Options.UseFont = True
+        Me.NewsDetailBox.Properties.Appearance.Font = New System.Drawing.Font("微软雅黑", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NewsDetailBox.Properties.Appearance.Options.UseFont = True
         Me.NewsDetailBox.Size = New System.Drawing.Size(990, 263)
         Me.NewsDetailBox.TabIndex = 1
         '
@@ -288,8 +288,8 @@ Partial Public Class MainForm
         Me.NCovOldPaperImgBox.Location = New System.Drawing.Point(10, 10)
         Me.NCovOldPaperImgBox.Name = "NCovOldPaperImgBox"
         Me.NCovOldPaperImgBox.Properties.AllowFocused = False
-        CType(Me.NCovOldPaperImgBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).Appearance.BackColor = System.Drawing.Color.Transparent
-        CType(Me.NCovOldPaperImgBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).Appearance.Options.UseBackColor = True
+        Me.NCovOldPaperImgBox.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.NCovOldPaperImgBox.Properties.Appearance.Options.UseBackColor = True
         Me.NCovOldPaperImgBox.Properties.ShowCameraMenuItem = DevExpress.XtraEditors.Controls.CameraMenuItemVisibility.Auto
         Me.NCovOldPaperImgBox.Properties.ShowMenu = False
         Me.NCovOldPaperImgBox.Properties.SizeMode = DevExpress.XtraEditors.Controls.PictureSizeMode.Stretch
@@ -311,8 +311,8 @@ Partial Public Class MainForm
         Me.NCovPreventImgBox.Location = New System.Drawing.Point(10, 10)
         Me.NCovPreventImgBox.Name = "NCovPreventImgBox"
         Me.NCovPreventImgBox.Properties.AllowFocused = False
-        CType(Me.NCovPreventImgBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).Appearance.BackColor = System.Drawing.Color.Transparent
-        CType(Me.NCovPreventImgBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).Appearance.Options.UseBackColor = True
+        Me.NCovPreventImgBox.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.NCovPreventImgBox.Properties.Appearance.Options.UseBackColor = True
         Me.NCovPreventImgBox.Properties.ShowCameraMenuItem = DevExpress.XtraEditors.Controls.CameraMenuItemVisibility.Auto
         Me.NCovPreventImgBox.Properties.ShowMenu = False
         Me.NCovPreventImgBox.Properties.SizeMode = DevExpress.XtraEditors.Controls.PictureSizeMode.Stretch
@@ -352,16 +352,16 @@ Partial Public Class MainForm
         Me.districtBox.EditValue = ""
         Me.districtBox.Location = New System.Drawing.Point(583, 595)
         Me.districtBox.Name = "districtBox"
-        CType(Me.districtBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AllowFocused = False
-        CType(Me.districtBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).Appearance.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        CType(Me.districtBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).Appearance.Options.UseFont = True
-        CType(Me.districtBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AppearanceDisabled.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        CType(Me.districtBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AppearanceDisabled.Options.UseFont = True
-        CType(Me.districtBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AppearanceFocused.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        CType(Me.districtBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AppearanceFocused.Options.UseFont = True
-        CType(Me.districtBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AppearanceReadOnly.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        CType(Me.districtBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AppearanceReadOnly.Options.UseFont = True
-        CType(Me.districtBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AutoHeight = False
+        Me.districtBox.Properties.AllowFocused = False
+        Me.districtBox.Properties.Appearance.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.districtBox.Properties.Appearance.Options.UseFont = True
+        Me.districtBox.Properties.AppearanceDisabled.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.districtBox.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.districtBox.Properties.AppearanceFocused.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.districtBox.Properties.AppearanceFocused.Options.UseFont = True
+        Me.districtBox.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.districtBox.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.districtBox.Properties.AutoHeight = False
         Me.districtBox.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.districtBox.Size = New System.Drawing.Size(200, 30)
         Me.districtBox.TabIndex = 6
@@ -372,16 +372,16 @@ Partial Public Class MainForm
         Me.cityBox.EditValue = ""
         Me.cityBox.Location = New System.Drawing.Point(321, 595)
         Me.cityBox.Name = "cityBox"
-        CType(Me.cityBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AllowFocused = False
-        CType(Me.cityBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).Appearance.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        CType(Me.cityBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).Appearance.Options.UseFont = True
-        CType(Me.cityBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AppearanceDisabled.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        CType(Me.cityBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AppearanceDisabled.Options.UseFont = True
-        CType(Me.cityBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AppearanceFocused.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        CType(Me.cityBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AppearanceFocused.Options.UseFont = True
-        CType(Me.cityBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AppearanceReadOnly.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        CType(Me.cityBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AppearanceReadOnly.Options.UseFont = True
-        CType(Me.cityBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AutoHeight = False
+        Me.cityBox.Properties.AllowFocused = False
+        Me.cityBox.Properties.Appearance.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.cityBox.Properties.Appearance.Options.UseFont = True
+        Me.cityBox.Properties.AppearanceDisabled.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.cityBox.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.cityBox.Properties.AppearanceFocused.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.cityBox.Properties.AppearanceFocused.Options.UseFont = True
+        Me.cityBox.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.cityBox.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.cityBox.Properties.AutoHeight = False
         Me.cityBox.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.cityBox.Size = New System.Drawing.Size(200, 30)
         Me.cityBox.TabIndex = 8
@@ -392,16 +392,16 @@ Partial Public Class MainForm
         Me.provinceBox.EditValue = ""
         Me.provinceBox.Location = New System.Drawing.Point(59, 595)
         Me.provinceBox.Name = "provinceBox"
-        CType(Me.provinceBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AllowFocused = False
-        CType(Me.provinceBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).Appearance.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        CType(Me.provinceBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).Appearance.Options.UseFont = True
-        CType(Me.provinceBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AppearanceDisabled.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        CType(Me.provinceBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AppearanceDisabled.Options.UseFont = True
-        CType(Me.provinceBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AppearanceFocused.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        CType(Me.provinceBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AppearanceFocused.Options.UseFont = True
-        CType(Me.provinceBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AppearanceReadOnly.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        CType(Me.provinceBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AppearanceReadOnly.Options.UseFont = True
-        CType(Me.provinceBox.Properties, DevExpress.XtraEditors.Repository.RepositoryItem).AutoHeight = False
+        Me.provinceBox.Properties.AllowFocused = False
+        Me.provinceBox.Properties.Appearance.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.provinceBox.Properties.Appearance.Options.UseFont = True
+        Me.provinceBox.Properties.AppearanceDisabled.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.provinceBox.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.provinceBox.Properties.AppearanceFocused.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.provinceBox.Properties.AppearanceFocused.Options.UseFont = True
+        Me.provinceBox.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.provinceBox.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.provinceBox.Properties.AutoHeight = False
         Me.provinceBox.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.provinceBox.Size = New System.Drawing.Size(200, 30)
         Me.provinceBox.TabIndex = 8
