@@ -283,7 +283,7 @@ Partial Public Class MainForm
         For Each child As News In item.news
             ' Column 0 holds the News object itself. The double-click and focus handlers read it
             ' back with GetValue(0).
-            Dim node As TreeListNode = NCovNewsTree.AppendNode(New Object() {child, child.pubDateStr, child.title.Trim, child.summary.Trim, child.infoSource, child.provinceName}, parent)
+            NCovNewsTree.AppendNode(New Object() {child, child.pubDateStr, child.title.Trim, child.summary.Trim, child.infoSource, child.provinceName}, parent)
         Next
         NCovNewsTree.EndUnboundLoad()
         NCovNewsTree.ExpandToLevel(0)
@@ -321,38 +321,38 @@ Partial Public Class MainForm
         Dim parent As TreeListNode = Nothing
         ' The country row is appended first so it becomes the parent of every province. Its values
         ' stay placeholders until the totals are summed after the loop.
-        Dim contry As TreeListNode = NCovCityTree.AppendNode(New Object() {Nothing, "全国"}, parent)
+        Dim country As TreeListNode = NCovCityTree.AppendNode(New Object() {Nothing, "全国"}, parent)
 
-        For Each child1 As NCovCity In NCovCityList.newslist
-            child1.curedPercent = String.Format("{0}%", Math.Round(CInt(child1.curedCount) / CInt(child1.confirmedCount) * 100, 2))
-            child1.deadPercent = String.Format("{0}%", Math.Round(CInt(child1.deadCount) / CInt(child1.confirmedCount) * 100, 2))
-            If CInt(child1.confirmedCount) = 0 Then
-                child1.curedPercent = "0%"
-                child1.deadPercent = "0%"
+        For Each province As NCovCity In NCovCityList.newslist
+            province.curedPercent = String.Format("{0}%", Math.Round(CInt(province.curedCount) / CInt(province.confirmedCount) * 100, 2))
+            province.deadPercent = String.Format("{0}%", Math.Round(CInt(province.deadCount) / CInt(province.confirmedCount) * 100, 2))
+            If CInt(province.confirmedCount) = 0 Then
+                province.curedPercent = "0%"
+                province.deadPercent = "0%"
             End If
 
-            Dim node1 As TreeListNode = NCovCityTree.AppendNode(New Object() {child1, child1.provinceName, child1.confirmedCount, child1.curedCount, child1.curedPercent, child1.deadCount, child1.deadPercent}, contry)
+            Dim provinceNode As TreeListNode = NCovCityTree.AppendNode(New Object() {province, province.provinceName, province.confirmedCount, province.curedCount, province.curedPercent, province.deadCount, province.deadPercent}, country)
 
-            confirmedCount += CInt(child1.confirmedCount)
-            suspectedCount += CInt(child1.suspectedCount)
-            curedCount += CInt(child1.curedCount)
-            deadCount += CInt(child1.deadCount)
+            confirmedCount += CInt(province.confirmedCount)
+            suspectedCount += CInt(province.suspectedCount)
+            curedCount += CInt(province.curedCount)
+            deadCount += CInt(province.deadCount)
 
-            If child1.cities.Count <= 0 Then Continue For
+            If province.cities.Count <= 0 Then Continue For
 
-            For Each child2 As City In child1.cities
+            For Each child As City In province.cities
                 ' City rows reuse NCovCity so they fill the same columns as province rows.
-                Dim city As New NCovCity(String.Format("{0}", child2.cityName), child2.confirmedCount, child2.suspectedCount, child2.curedCount, child2.deadCount)
-                city.curedPercent = String.Format("{0}%", Math.Round(CInt(child2.curedCount) / CInt(child2.confirmedCount) * 100, 2))
-                city.deadPercent = String.Format("{0}%", Math.Round(CInt(child2.deadCount) / CInt(child2.confirmedCount) * 100, 2))
+                Dim city As New NCovCity(String.Format("{0}", child.cityName), child.confirmedCount, child.suspectedCount, child.curedCount, child.deadCount)
+                city.curedPercent = String.Format("{0}%", Math.Round(CInt(child.curedCount) / CInt(child.confirmedCount) * 100, 2))
+                city.deadPercent = String.Format("{0}%", Math.Round(CInt(child.deadCount) / CInt(child.confirmedCount) * 100, 2))
                 ' This replaces the NaN that 0/0 gives in the two lines above. It runs after them
                 ' so its value wins.
-                If CInt(child2.confirmedCount) = 0 Then
+                If CInt(child.confirmedCount) = 0 Then
                     city.curedPercent = "0%"
                     city.deadPercent = "0%"
                 End If
 
-                Dim node2 As TreeListNode = NCovCityTree.AppendNode(New Object() {city, city.provinceName, city.confirmedCount, city.curedCount, city.curedPercent, city.deadCount, city.deadPercent}, node1)
+                NCovCityTree.AppendNode(New Object() {city, city.provinceName, city.confirmedCount, city.curedCount, city.curedPercent, city.deadCount, city.deadPercent}, provinceNode)
             Next
         Next
 
@@ -360,15 +360,15 @@ Partial Public Class MainForm
         ' Example: 50 cured of 1000 and 0 of 100 give 50 / 1100 = 4.55%.
         curedPercent = String.Format("{0}%", Math.Round(curedCount / confirmedCount * 100, 2))
         deadPercent = String.Format("{0}%", Math.Round(deadCount / confirmedCount * 100, 2))
-        contry.SetValue(0, New NCovCity("全国", confirmedCount.ToString, suspectedCount.ToString, curedCount.ToString, deadCount.ToString))
-        contry.SetValue(1, "全国")
+        country.SetValue(0, New NCovCity("全国", confirmedCount.ToString, suspectedCount.ToString, curedCount.ToString, deadCount.ToString))
+        country.SetValue(1, "全国")
         ' Column indexes 0 to 6 must match the order of the arrays passed to AppendNode for
         ' province and city rows.
-        contry.SetValue(2, confirmedCount)
-        contry.SetValue(3, curedCount)
-        contry.SetValue(4, curedPercent)
-        contry.SetValue(5, deadCount)
-        contry.SetValue(6, deadPercent)
+        country.SetValue(2, confirmedCount)
+        country.SetValue(3, curedCount)
+        country.SetValue(4, curedPercent)
+        country.SetValue(5, deadCount)
+        country.SetValue(6, deadPercent)
         NCovCityTree.EndUnboundLoad()
         NCovCityTree.ExpandToLevel(0)
 
@@ -399,7 +399,7 @@ Partial Public Class MainForm
 
         For Each child As NCovSame In NCovSameList.newslist
             ' The number and sub-number are joined with a space into one column.
-            Dim node As TreeListNode = NCovSameTree.AppendNode(New Object() {child, child.date, objType(child.type), String.Format("{0} {1}", child.no, child.no_sub), child.pos_start, child.pos_end, child.who}, parent)
+            NCovSameTree.AppendNode(New Object() {child, child.date, objType(child.type), String.Format("{0} {1}", child.no, child.no_sub), child.pos_start, child.pos_end, child.who}, parent)
         Next
 
         NCovSameTree.EndUnboundLoad()
@@ -428,7 +428,7 @@ Partial Public Class MainForm
         Dim parent As TreeListNode = Nothing
 
         For Each child As NCovNearby In NCovNearByList.newslist
-            Dim node As TreeListNode = NCovNearByTree.AppendNode(New Object() {child, child.locale, child.address, child.lng, child.lat, child.source}, parent)
+            NCovNearByTree.AppendNode(New Object() {child, child.locale, child.address, child.lng, child.lat, child.source}, parent)
         Next
 
         NCovNearByTree.EndUnboundLoad()
@@ -457,7 +457,7 @@ Partial Public Class MainForm
         Dim parent As TreeListNode = Nothing
 
         For Each child As Rumour In NCovRumour.newslist
-            Dim node As TreeListNode = NCovRumourTree.AppendNode(New Object() {child, child.date, child.explain, child.title, child.desc, child.author}, parent)
+            NCovRumourTree.AppendNode(New Object() {child, child.date, child.explain, child.title, child.desc, child.author}, parent)
         Next
 
         NCovRumourTree.EndUnboundLoad()
