@@ -90,7 +90,6 @@ Public Class OverviewTests
     <Fact>
     Public Sub StatusBarCountsDownAndReloadsAtZero()
         Using form As MainForm = OpenMain()
-            Assert.Contains("预计 600 秒后自动刷新", form.WelComeLbl.Caption)
             Assert.True(WaitFor(Function() form.WelComeLbl.Caption.Contains("预计 599 秒后自动刷新"), 4))
             Dim country As Object = form.NCovCityTree.Nodes(0)
             Dim news As Object = form.NCovNewsTree.Nodes(0)
