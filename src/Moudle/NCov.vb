@@ -15,22 +15,22 @@ Public Class MD_NCov
     ''' <returns></returns>
     Public Shared Function GetNCov(ScanDate As String) As MD_NCov
 
-        Dim HtmlCode As String = ""
+        Dim result As String = ""
 
         ' With = Visual Basic treats Nothing as equal to an empty string, so a Nothing ScanDate
         ' also asks for the latest data instead of failing.
         If ScanDate = String.Empty Then
-            HtmlCode = Utility.Network.Http.IM_Http.DoGet("http://api.tianapi.com", "txapi/ncov/index", "key=YOUR_API_KEY", 0)
+            result = Utility.Network.Http.IM_Http.DoGet("http://api.tianapi.com", "txapi/ncov/index", "key=YOUR_API_KEY", 0)
         Else
             ' ScanDate is placed into the query as it stands, with no encoding or format check, so
             ' it has to be in the form the service accepts.
-            HtmlCode = Utility.Network.Http.IM_Http.DoGet("http://api.tianapi.com", "txapi/ncov/index", $"key=YOUR_API_KEY&date={ScanDate}", 0)
+            result = Utility.Network.Http.IM_Http.DoGet("http://api.tianapi.com", "txapi/ncov/index", $"key=YOUR_API_KEY&date={ScanDate}", 0)
         End If
 
         ' The raw response is echoed before parsing, so the exact text handed to the parser can be
         ' seen.
-        Console.WriteLine(HtmlCode)
-        Return Utility.FileSystem.String.IM_Json.LoadObject(Of MD_NCov)(HtmlCode)
+        Console.WriteLine(result)
+        Return Utility.FileSystem.String.IM_Json.LoadObject(Of MD_NCov)(result)
     End Function
 
     ''' <summary>
@@ -221,16 +221,16 @@ Public Class MD_NCovCity
     ''' <returns></returns>
     Public Shared Function GetNCovCity(ScanDate As String) As MD_NCovCity
 
-        Dim HtmlCode As String = ""
+        Dim result As String = ""
 
         If ScanDate = String.Empty Then
-            HtmlCode = Utility.Network.Http.IM_Http.DoGet("http://api.tianapi.com", "txapi/ncovcity/index", "key=YOUR_API_KEY", 0)
+            result = Utility.Network.Http.IM_Http.DoGet("http://api.tianapi.com", "txapi/ncovcity/index", "key=YOUR_API_KEY", 0)
         Else
-            HtmlCode = Utility.Network.Http.IM_Http.DoGet("http://api.tianapi.com", "txapi/ncovcity/index", $"key=YOUR_API_KEY&date={ScanDate}", 0)
+            result = Utility.Network.Http.IM_Http.DoGet("http://api.tianapi.com", "txapi/ncovcity/index", $"key=YOUR_API_KEY&date={ScanDate}", 0)
         End If
 
-        Console.WriteLine(HtmlCode)
-        Return Utility.FileSystem.String.IM_Json.LoadObject(Of MD_NCovCity)(HtmlCode)
+        Console.WriteLine(result)
+        Return Utility.FileSystem.String.IM_Json.LoadObject(Of MD_NCovCity)(result)
     End Function
 
     Public Shared Function Load(Json As String) As MD_NCovCity
